@@ -9,7 +9,7 @@ Partial Public Class NorsaTixDataSet
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddCompaniesRow( _
+        Public Overloads Function AddCompaniesRow( _
                     ByVal CompanyId As String,  _
                     ByVal CompanyName As String,  _
                     ByVal Description As String,  _
