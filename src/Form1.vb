@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' Friend so other code in this assembly can read it. Both arrays hold 8 bytes, so any cipher
     ''' given them must accept a 64-bit key and IV.
     ''' </summary>
-    Friend Key() As Byte = {0, 0, 0, 0, 0, 0, 0, 0}
+    Friend Key() As Byte = {23, 61, 107, 149, 191, 47, 211, 89}
     Friend IV() As Byte = {0, 0, 0, 0, 0, 0, 0, 0}
     ''' <summary>
     ''' Opens the database file inside dataFolder. Windows paths ignore case, so this
