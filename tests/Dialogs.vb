@@ -18,14 +18,17 @@ Public Class Dialogs
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If Not f.Visible OrElse TypeOf f Is SylaVia.Form1 OrElse mHandled.Contains(f) Then Continue For
-            mHandled.Add(f)
+            If Not f.Visible OrElse TypeOf f Is SylaVia.Form1 Then Continue For
             If f.GetType.Name = "MessageBoxForm" Then
+                ' Answered on every tick until it closes: ShowDialog clears an answer given early.
                 Dim text As String = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
-                Messages.Add(text)
+                If mHandled.Add(f) Then Messages.Add(text)
                 f.DialogResult = mAnswer(text)
             ElseIf mOther IsNot Nothing Then
-                mOther(f)
+                f.BeginInvoke(mOther, f)
+            Else
+                Messages.Add(f.GetType.Name & ": " & f.Text)
+                f.Close()
             End If
         Next
     End Sub

@@ -19,6 +19,8 @@ Public Class FormTests
             Dim form = install.Show()
             Dim chosen As String = Path.Combine(install.Folder, "old.dat")
             File.WriteAllText(chosen, "")
+            ' Mono's dialog otherwise starts in a Desktop folder that this machine lacks.
+            form.OpenFileDialog1.InitialDirectory = install.Folder
             Using New Dialogs(other:=Dialogs.Choosing(form.OpenFileDialog1, chosen))
                 form.Button3.PerformClick()
             End Using
