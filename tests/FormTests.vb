@@ -62,11 +62,9 @@ Public Class FormTests
             install.AddRow("LogItems2", "Id", "b", "Text", New String("x"c, 3001))
             install.AddRow("LogItems2", "Id", "c", "Text", "")
             install.Show()
-            If asRows Then
-                install.Form.OutputLogsAsRowsToolStripMenuItem.PerformClick()
-            Else
-                install.Form.OutputLogsAsTablesToolStripMenuItem.PerformClick()
-            End If
+            install.Form.OutputLogsAsRowsToolStripMenuItem.PerformClick()
+            If Not asRows Then install.Form.OutputLogsAsTablesToolStripMenuItem.PerformClick()
+            Assert.Equal(Not asRows, GetType(SylaVia.Form1).GetField("logsAsTables", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(install.Form))
             Assert.Equal({"Database conversion complete"}, install.Convert())
 
             Dim blocks = Install.Query("SELECT i.ItemId, d.SeqNo, length(d.Text) AS Size FROM LogItems i JOIN LogDataIndex x ON x.LogItemId = i.LogItemId " &
