@@ -322,18 +322,23 @@ Namespace Global.System.Data.SqlServerCe
             End Using
             If wasClosed Then connection.Close()
 
-            Dim insert As New SqlCeCommand("INSERT INTO [" & table & "] ([" & String.Join("], [", columns) & "]) VALUES (" &
-                String.Join(", ", columns.ConvertAll(Function(c) "@p" & (columns.IndexOf(c) + 1))) & ")", connection)
-            Dim update As New SqlCeCommand("UPDATE [" & table & "] SET " &
-                String.Join(", ", columns.ConvertAll(Function(c) "[" & c & "] = @p" & (columns.IndexOf(c) + 1))) & " WHERE " &
-                String.Join(" AND ", keys.ConvertAll(Function(k) "[" & k & "] = @k" & (keys.IndexOf(k) + 1))), connection)
-            For Each c As String In columns
-                insert.Parameters.Add(New SqlCeParameter With {.ParameterName = "@p" & (columns.IndexOf(c) + 1), .SourceColumn = c})
-                update.Parameters.Add(New SqlCeParameter With {.ParameterName = "@p" & (columns.IndexOf(c) + 1), .SourceColumn = c})
+            Dim insert As New SqlCeCommand(Nothing, connection)
+            Dim update As New SqlCeCommand(Nothing, connection)
+            Dim values As New List(Of String)
+            Dim sets As New List(Of String)
+            Dim wheres As New List(Of String)
+            For i As Integer = 0 To columns.Count - 1
+                values.Add("@p" & (i + 1))
+                sets.Add("[" & columns(i) & "] = @p" & (i + 1))
+                insert.Parameters.Add(New SqlCeParameter With {.ParameterName = "@p" & (i + 1), .SourceColumn = columns(i)})
+                update.Parameters.Add(New SqlCeParameter With {.ParameterName = "@p" & (i + 1), .SourceColumn = columns(i)})
             Next
-            For Each k As String In keys
-                update.Parameters.Add(New SqlCeParameter With {.ParameterName = "@k" & (keys.IndexOf(k) + 1), .SourceColumn = k, .SourceVersion = DataRowVersion.Original})
+            For i As Integer = 0 To keys.Count - 1
+                wheres.Add("[" & keys(i) & "] = @k" & (i + 1))
+                update.Parameters.Add(New SqlCeParameter With {.ParameterName = "@k" & (i + 1), .SourceColumn = keys(i), .SourceVersion = DataRowVersion.Original})
             Next
+            insert.CommandText = "INSERT INTO [" & table & "] ([" & String.Join("], [", columns) & "]) VALUES (" & String.Join(", ", values) & ")"
+            update.CommandText = "UPDATE [" & table & "] SET " & String.Join(", ", sets) & " WHERE " & String.Join(" AND ", wheres)
             If adapter.InsertCommand Is Nothing Then adapter.InsertCommand = insert
             If adapter.UpdateCommand Is Nothing Then adapter.UpdateCommand = update
         End Sub
