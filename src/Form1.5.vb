@@ -225,7 +225,7 @@ Partial Public Class Form1
                         'Add to Skills table
                         r = Me.NorsaTixDataSet.Skills.NewRow
                         r(0) = GetStringKey()
-                        r.Skill = StringLimit(skill, 50)
+                        r.Skill = StringLimit(skill.Trim, 50)
                         r.SkillType = skillType
                         r.SectorId = generalSector
                         r.EndEdit()

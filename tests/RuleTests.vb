@@ -45,7 +45,7 @@ Public Class RuleTests
         Using install As New Install
             install.AddRow("KeySkills", "KeySkill", "C#")
             install.AddRow("PrimarySkills", "PrimarySkill", "SQL")
-            install.AddRow("Contacts", "ContactId", "c", "KeySkill", "C#,Java", "PrimarySkills", "SQL,,Java")
+            install.AddRow("Contacts", "ContactId", "c", "KeySkill", "C#, Java", "PrimarySkills", "SQL,, Java")
             install.Convert()
 
             Assert.Equal({"C#", "Java", "SQL"}, Column("SELECT Skill FROM Skills ORDER BY Skill"))
