@@ -42,84 +42,88 @@ Partial Public Class Form1
             connect = "Data Source = " & dataFolder & "\NorsaTix.sdf; Password = YOUR_DB_PASSWORD"
             dbConnect.ConnectionString = connect
 
-            dbConnect.Open()
-            notesTableAdapter = New SqlCeDataAdapter
-            notesTableAdapter.SelectCommand = New SqlCeCommand("Select * FROM Notes", dbConnect)
-            ' The command builder derives the INSERT command from the SELECT, and the adapter
-            ' needs that for the Update on Notes further down.
-            Dim notesCommandBuilder As New SqlCeCommandBuilder
-            notesCommandBuilder.DataAdapter = notesTableAdapter
-            Cursor.Current = Cursors.WaitCursor
+            Try
+                dbConnect.Open()
+                notesTableAdapter = New SqlCeDataAdapter
+                notesTableAdapter.SelectCommand = New SqlCeCommand("Select * FROM Notes", dbConnect)
+                ' The command builder derives the INSERT command from the SELECT, and the adapter
+                ' needs that for the Update on Notes further down.
+                Dim notesCommandBuilder As New SqlCeCommandBuilder
+                notesCommandBuilder.DataAdapter = notesTableAdapter
+                Cursor.Current = Cursors.WaitCursor
 
-            Users()
-            Sectors()
-            Skills()
-            Addresses()
-            Attachments()
-            BankDetails()
-            CandidateRefs()
-            Candidates()
-            CandidatesList2()
-            Companies()
-            Contacts()
-            Contracts2()
-            DeskTop()
-            DiaryTable()
-            Interviews() 'interviews before vacancyuserefs
-            Locations()
-            LogItems()
-            LogNotes()
-            OperativesTime()
-            Positions()
-            Services()
-            Settings()
-            SMSTexts()
-            Status()
-            Types()
-            Vacancies()
+                Users()
+                Sectors()
+                Skills()
+                Addresses()
+                Attachments()
+                BankDetails()
+                CandidateRefs()
+                Candidates()
+                CandidatesList2()
+                Companies()
+                Contacts()
+                Contracts2()
+                DeskTop()
+                DiaryTable()
+                Interviews() 'interviews before vacancyuserefs
+                Locations()
+                LogItems()
+                LogNotes()
+                OperativesTime()
+                Positions()
+                Services()
+                Settings()
+                SMSTexts()
+                Status()
+                Types()
+                Vacancies()
 
-            ' Skills rows are saved one at a time, so a rejected row is reported and the rest are
-            ' still written.
-            For Each dr In NorsaTixDataSet.Skills.Rows
+                ' Skills rows are saved one at a time, so a rejected row is reported and the rest are
+                ' still written.
+                For Each dr In NorsaTixDataSet.Skills.Rows
+                    Try
+                        SkillsTableAdapter1.Update(dr)
+                    Catch exmess
+                        MessageBox.Show("Skills " + dr(0) + "  " + exmess.ToString)
+                    End Try
+                Next
+                ' The count is of rows in the dataset, so it includes rows whose save failed.
+                ListBox1.Items.Add((NorsaTixDataSet.Skills.Rows.Count).ToString & " Skills")
                 Try
-                    SkillsTableAdapter1.Update(dr)
-                Catch exmess
-                    MessageBox.Show("Skills " + dr(0) + "  " + exmess.ToString)
+                    ' Only a SelectCommand is set; the builder supplies the commands Update needs to
+                    ' insert the SkillInstances rows.
+                    Dim skillinstanceAdapter1 As New SqlCeDataAdapter
+                    skillinstanceAdapter1.SelectCommand = New SqlCeCommand("Select * FROM SkillInstances", dbConnect)
+                    Dim skillinstanceCommandBuilder As New SqlCeCommandBuilder
+                    skillinstanceCommandBuilder.DataAdapter = skillinstanceAdapter1
+                    skillinstanceAdapter1.Update(NorsaTixDataSet.SkillInstances)
+                    ListBox1.Items.Add((NorsaTixDataSet.SkillInstances.Rows.Count).ToString & " SkillInstances")
+                Catch exSkillInstances As Exception
+                    MessageBox.Show("Skill Instances " & exSkillInstances.ToString)
                 End Try
-            Next
-            ' The count is of rows in the dataset, so it includes rows whose save failed.
-            ListBox1.Items.Add((NorsaTixDataSet.Skills.Rows.Count).ToString & " Skills")
-            Try
-                ' Only a SelectCommand is set; the builder supplies the commands Update needs to
-                ' insert the SkillInstances rows.
-                Dim skillinstanceAdapter1 As New SqlCeDataAdapter
-                skillinstanceAdapter1.SelectCommand = New SqlCeCommand("Select * FROM SkillInstances", dbConnect)
-                Dim skillinstanceCommandBuilder As New SqlCeCommandBuilder
-                skillinstanceCommandBuilder.DataAdapter = skillinstanceAdapter1
-                skillinstanceAdapter1.Update(NorsaTixDataSet.SkillInstances)
-                ListBox1.Items.Add((NorsaTixDataSet.SkillInstances.Rows.Count).ToString & " SkillInstances")
-            Catch exSkillInstances As Exception
-                MessageBox.Show("Skill Instances " & exSkillInstances.ToString)
-            End Try
 
-            Try
-                Dim segmentinstanceAdapter1 As New SqlCeDataAdapter
-                segmentinstanceAdapter1.SelectCommand = New SqlCeCommand("Select * FROM SgmtInstances", dbConnect)
-                Dim segmentinstanceCommandBuilder As New SqlCeCommandBuilder
-                segmentinstanceCommandBuilder.DataAdapter = segmentinstanceAdapter1
-                segmentinstanceAdapter1.Update(NorsaTixDataSet.SgmtInstances)
-                ListBox1.Items.Add((NorsaTixDataSet.SgmtInstances.Rows.Count).ToString & " Segment Instances")
-            Catch exSegments As Exception
-                MessageBox.Show("Segment Instances " & exSegments.ToString)
-            End Try
+                Try
+                    Dim segmentinstanceAdapter1 As New SqlCeDataAdapter
+                    segmentinstanceAdapter1.SelectCommand = New SqlCeCommand("Select * FROM SgmtInstances", dbConnect)
+                    Dim segmentinstanceCommandBuilder As New SqlCeCommandBuilder
+                    segmentinstanceCommandBuilder.DataAdapter = segmentinstanceAdapter1
+                    segmentinstanceAdapter1.Update(NorsaTixDataSet.SgmtInstances)
+                    ListBox1.Items.Add((NorsaTixDataSet.SgmtInstances.Rows.Count).ToString & " Segment Instances")
+                Catch exSegments As Exception
+                    MessageBox.Show("Segment Instances " & exSegments.ToString)
+                End Try
 
-            ' Update is skipped when Notes is empty; the count line is still added, showing 0.
-            If NorsaTixDataSet.Notes.Rows.Count > 0 Then
-                notesTableAdapter.Update(NorsaTixDataSet.Notes)
-            End If
-            ListBox1.Items.Add((NorsaTixDataSet.Notes.Rows.Count).ToString & " Notes")
-            Cursor.Current = Cursors.Default
-            MessageBox.Show("Database conversion complete")
+                ' Update is skipped when Notes is empty; the count line is still added, showing 0.
+                If NorsaTixDataSet.Notes.Rows.Count > 0 Then
+                    notesTableAdapter.Update(NorsaTixDataSet.Notes)
+                End If
+                ListBox1.Items.Add((NorsaTixDataSet.Notes.Rows.Count).ToString & " Notes")
+                Cursor.Current = Cursors.Default
+                MessageBox.Show("Database conversion complete")
+            Finally
+                dbConnect.Close()
+            End Try
 
         End If
         ' This runs whether or not the conversion ran. All four moves share one Try, so the first

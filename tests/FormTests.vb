@@ -98,7 +98,7 @@ Public Class FormTests
         Using install As New Install
             install.Convert()
             Dim connection = CType(GetType(SylaVia.Form1).GetField("dbConnect", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(install.Form), Data.Common.DbConnection)
-            Assert.Equal(ConnectionState.Open, connection.State)
+            Assert.Equal(ConnectionState.Closed, connection.State)
             install.Form.Button2.PerformClick()
             Assert.Equal(ConnectionState.Closed, connection.State)
             Assert.True(install.Form.IsDisposed)
