@@ -131,7 +131,7 @@ Partial Public Class Form1
                         Catch ex As InvalidCastException
                             newRow.CurrentSalary = 0
                         End Try
-                        newRow.SubLocation = StringLimit(row("Sector").ToString, 50)
+                        If newRow.SubLocation = "" Then newRow.SubLocation = StringLimit(row("Sector").ToString, 50)
                         newRow.EndEdit()
                         NorsaTixDataSet.Candidates.AddCandidatesRow(newRow)
                     Catch ex As Exception
