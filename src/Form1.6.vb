@@ -42,19 +42,20 @@ Partial Public Class Form1
 
         count = 0
         For Each r In ds.Tables("Locations").Rows
-            ' A failure on one source row is swallowed silently, and the loop moves on to the next
-            ' row.
+            ' A failure on one source row is reported in a message box, and the loop moves on to
+            ' the next row.
             Try
-                ' The full source value is compared with the stored names. It is truncated to 50
-                ' characters only after the check.
-                If Not existing.Contains(r(0)) Then
+                ' The source value is truncated to 50 characters before it is compared with the
+                ' stored names.
+                If Not existing.Contains(StringLimit(r(0).ToString, 50)) Then
                     l = DirectCast(NorsaTixDataSet.Locations.NewRow, NorsaTixDataSet.LocationsRow)
                     l(0) = GetStringKey()
                     l.Location = StringLimit(r(0).ToString, 50)
                     NorsaTixDataSet.Locations.AddLocationsRow(l)
+                    existing.Add(l.Location)
                 End If
             Catch ex As Exception
-
+                MessageBox.Show(ex.ToString)
             End Try
         Next
 
@@ -357,9 +358,6 @@ Partial Public Class Form1
                 ' PaymentMade False.
                 l.DayPremium = 0
                 l.OperativeName = StringLimit(r("OperativeName").ToString, 30)
-                ' This overwrites the PayRollNotes copied above, so the column is always stored
-                ' empty.
-                l.PayRollNotes = ""
                 l.HoursOfWork = ""
                 l.PaymentMade = False
                 NorsaTixDataSet.OperativesTime.AddOperativesTimeRow(l)

@@ -28,6 +28,7 @@ Public Class ConversionTests
             Assert.Equal(4, Install.Query("SELECT * FROM Types").Rows.Count)
             Assert.Equal(4, Install.Query("SELECT * FROM SkillInstances").Rows.Count)
             Assert.Equal("SubLocation0", Install.Query("SELECT SubLocation FROM Candidates").Rows(0)(0))
+            Assert.Equal("PayRollNotes0", Install.Query("SELECT PayRollNotes FROM OperativesTime").Rows(0)(0))
             Assert.Contains("1 Contacts", install.Form.ListBox1.Items.Cast(Of String))
             Assert.False(install.Form.Button1.Enabled)
         End Using

@@ -108,9 +108,11 @@ Public Class RuleTests
             Install.Execute("INSERT INTO Locations (LocationId, Location) VALUES ('old', 'Leeds')", "C:\program files\EVRORO\SylaVia\NorsaTix.sdf")
             install.AddRow("Locations", "Location", "Leeds")
             install.AddRow("Locations", "Location", "York")
+            install.AddRow("Locations", "Location", New String("y"c, 60))
+            install.AddRow("Locations", "Location", New String("y"c, 60))
             install.Convert()
-            Assert.Equal({"Leeds", "York"}, Column("SELECT Location FROM Locations ORDER BY Location"))
-            Assert.Contains("1 Locations", install.Form.ListBox1.Items.Cast(Of String))
+            Assert.Equal({"Leeds", "York", New String("y"c, 50)}, Column("SELECT Location FROM Locations ORDER BY Location"))
+            Assert.Contains("2 Locations", install.Form.ListBox1.Items.Cast(Of String))
         End Using
     End Sub
 
