@@ -444,7 +444,8 @@ Partial Public Class Form1
 
         ProgressBar1.PerformStep()
 
-        If ds.Tables("Sectors").Rows.Count = 0 Then
+        If ds.Tables("Sectors").Rows.Count = 0 AndAlso ds.Tables("KeySkills").Rows.Count = 0 AndAlso _
+        ds.Tables("PrimarySkills").Rows.Count = 0 Then
             Exit Sub
         End If
 

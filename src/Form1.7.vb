@@ -8,9 +8,11 @@ Partial Public Class Form1
         ' The step is taken before the empty check, so the bar advances once per table even when
         ' nothing is copied.
         ProgressBar1.PerformStep()
-        ' When the source has no sectors, this returns before the four default sectors are added.
+        ' When the source has no sectors and no skills, this returns before the four default
+        ' sectors are added.
         ' Defaults appear only when there is data to migrate.
-        If ds.Tables("Sectors").Rows.Count = 0 Then
+        If ds.Tables("Sectors").Rows.Count = 0 AndAlso ds.Tables("KeySkills").Rows.Count = 0 AndAlso _
+        ds.Tables("PrimarySkills").Rows.Count = 0 Then
             Return
         End If
         SectorsTableAdapter1.Connection = dbConnect

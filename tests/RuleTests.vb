@@ -68,6 +68,11 @@ Public Class RuleTests
             Assert.Equal({common}, Column("SELECT SectorId FROM JobTitles"))
             Assert.Equal({common}, Column("SELECT SectorId FROM Skills"))
         End Using
+        Using install As New Install
+            install.AddRow("KeySkills", "KeySkill", "C#")
+            install.Convert()
+            Assert.Equal(Column("SELECT SectorId FROM Sectors WHERE Sector = 'Common'"), Column("SELECT SectorId FROM Skills"))
+        End Using
     End Sub
 
     ' Every user gets an Id 28 setting; Admin gets Id 1 and 25 only when no such row exists.
