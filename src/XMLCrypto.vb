@@ -17,7 +17,7 @@ Public Class XMLCrypto
 
     Public Sub New()
 
-        ReDim mKey(7)
+        mKey = Nothing
         ReDim mIV(7)
         mDES = New DESCryptoServiceProvider
     End Sub
