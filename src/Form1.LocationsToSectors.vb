@@ -308,7 +308,6 @@ Partial Public Class Form1
 
         OperativesTimeTableAdapter1.Connection = dbConnect
         Dim l As NorsaTixDataSet.OperativesTimeRow
-        Dim ll As NorsaTixDataSet.OperativesTimeRow
 
 
         Dim count As Integer
@@ -402,7 +401,6 @@ Partial Public Class Form1
 
         JobTitlesTableAdapter1.Connection = dbConnect
         Dim l As NorsaTixDataSet.JobTitlesRow
-        Dim ll As NorsaTixDataSet.JobTitlesRow
 
         Dim count As Integer
         count = 0
@@ -451,7 +449,6 @@ Partial Public Class Form1
 
         SectorsTableAdapter1.Connection = dbConnect
         Dim l As NorsaTixDataSet.SectorsRow
-        Dim ll As NorsaTixDataSet.SectorsRow
 
         Dim count As Integer
         count = 0
