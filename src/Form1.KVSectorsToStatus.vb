@@ -53,7 +53,7 @@ Partial Public Class Form1
         ' still saved.
         For Each sector In NorsaTixDataSet.Sectors.Rows
             Try
-                SectorsTableAdapter1.Update(CType(sector, DataRow))
+                SectorsTableAdapter1.Update(sector)
             Catch ex As Exception
                 MessageBox.Show("Sectors " + sector(0) + "  " + ex.ToString)
             End Try
@@ -82,7 +82,7 @@ Partial Public Class Form1
 
         For Each segment In NorsaTixDataSet.Segments.Rows
             Try
-                SegmentsTableAdapter1.Update(CType(segment, DataRow))
+                SegmentsTableAdapter1.Update(segment)
             Catch ex As Exception
                 MessageBox.Show("Segments " + segment(0) + "  " + ex.ToString)
             End Try
@@ -126,8 +126,8 @@ Partial Public Class Form1
                 service.ConnectionString = ""
                 service.LogonName = ""
                 service.Password = ""
-                service.AuthorisationCode = CStr(dsRow("Code").ToString)
-                service.SiteCode = CStr(dsRow("Site").ToString)
+                service.AuthorisationCode = dsRow("Code").ToString
+                service.SiteCode = dsRow("Site").ToString
                 service.ExpiryDate = CDate(dsRow("ExpiryDate"))
                 service.UsersLicenced = CInt(dsRow("PCLimit"))
                 service.Status = "Active"
@@ -273,7 +273,7 @@ Partial Public Class Form1
 
         For Each setting In NorsaTixDataSet.Settings.Rows
             Try
-                SettingsTableAdapter1.Update(CType(setting, DataRow))
+                SettingsTableAdapter1.Update(setting)
             Catch ex As Exception
                 MessageBox.Show("Settings " + setting(0) + "  " + ex.ToString)
             End Try
@@ -414,7 +414,7 @@ Partial Public Class Form1
 
         For Each stat In NorsaTixDataSet.Status.Rows
             Try
-                StatusTableAdapter1.Update(CType(stat, DataRow))
+                StatusTableAdapter1.Update(stat)
             Catch ex As Exception
                 MessageBox.Show("Status " + stat(0) + "  " + ex.ToString)
             End Try

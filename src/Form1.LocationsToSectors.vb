@@ -102,7 +102,7 @@ Partial Public Class Form1
             ' added for it remain in their tables.
             Try
 
-                l = DirectCast(NorsaTixDataSet.LogItems.NewLogItemsRow, NorsaTixDataSet.LogItemsRow)
+                l = NorsaTixDataSet.LogItems.NewLogItemsRow
                 ' ClearNulls runs before the assignments below, so those values take precedence
                 ' over anything it sets on the row.
                 ClearNulls(l, r)

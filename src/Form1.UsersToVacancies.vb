@@ -45,7 +45,7 @@ Partial Public Class Form1
 
         For Each user In NorsaTixDataSet.Users.Rows
             Try
-                UsersTableAdapter1.Update(CType(user, DataRow))
+                UsersTableAdapter1.Update(user)
             Catch ex As Exception
                 MessageBox.Show("Users " + user(0) + "  " + ex.ToString)
             End Try
@@ -82,7 +82,7 @@ Partial Public Class Form1
 
         For Each type In NorsaTixDataSet.Types.Rows
             Try
-                TypesTableAdapter1.Update(CType(type, DataRow))
+                TypesTableAdapter1.Update(type)
             Catch ex As Exception
                 MessageBox.Show("Types " + type(0) + "  " + ex.ToString)
             End Try
