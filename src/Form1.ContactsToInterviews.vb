@@ -253,9 +253,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Function FindSkill(ByVal skill As String) As String
         Dim r() As NorsaTixDataSet.SkillsRow
-        ' Single quotes are doubled because the value is placed inside a quoted DataTable.Select
-        ' filter. A name like O'Brien would otherwise break the expression.
-        r = Me.NorsaTixDataSet.Skills.Select(String.Format("Skill = '{0}'", skill.Replace("'", "''").Trim))
+        ' The name is trimmed and cut to 50 characters as it is stored. Single quotes are then
+        ' doubled because the value is placed inside a quoted DataTable.Select filter. A name like
+        ' O'Brien would otherwise break the expression.
+        r = Me.NorsaTixDataSet.Skills.Select(String.Format("Skill = '{0}'", StringLimit(skill.Trim, 50).Replace("'", "''")))
         If r.Length > 0 Then
             Return r(0)(0)
         Else

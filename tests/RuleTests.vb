@@ -39,17 +39,21 @@ Public Class RuleTests
         End Using
     End Sub
 
-    ' Skill lists become Skills rows, one for each name, and a SkillInstances row for each entry.
+    ' Skill lists become Skills rows, one for each name as stored (trimmed, at most 50 characters),
+    ' and a SkillInstances row for each entry.
     <Fact>
     Public Sub SkillsAreStoredOnceAndLinkedByInstances()
         Using install As New Install
+            Dim longSkill As String = New String("s"c, 60)
             install.AddRow("KeySkills", "KeySkill", "C#")
+            install.AddRow("KeySkills", "KeySkill", longSkill)
             install.AddRow("PrimarySkills", "PrimarySkill", "SQL")
-            install.AddRow("Contacts", "ContactId", "c", "KeySkill", "C#, Java", "PrimarySkills", "SQL,, Java")
+            install.AddRow("Contacts", "ContactId", "c", "KeySkill", "C#, Java, " & longSkill, "PrimarySkills", "SQL,, Java")
             install.Convert()
 
-            Assert.Equal({"C#", "Java", "SQL"}, Column("SELECT Skill FROM Skills ORDER BY Skill"))
-            Assert.Equal({"C#", "Java", "Java", "SQL"}, Column("SELECT s.Skill FROM SkillInstances i JOIN Skills s ON s.SkillId = i.SkillId WHERE i.ObjectId = 'c' ORDER BY s.Skill"))
+            Dim stored As String = longSkill.Substring(0, 50)
+            Assert.Equal({"C#", "Java", "SQL", stored}, Column("SELECT Skill FROM Skills ORDER BY Skill"))
+            Assert.Equal({"C#", "Java", "Java", "SQL", stored}, Column("SELECT s.Skill FROM SkillInstances i JOIN Skills s ON s.SkillId = i.SkillId WHERE i.ObjectId = 'c' ORDER BY s.Skill"))
             Assert.Equal({"True:::"}, Column("SELECT HasSkills || ':' || KeySkill || ':' || PrimarySkills || ':' FROM Contacts").Select(Function(s) s.Replace("1:", "True:")))
         End Using
     End Sub
